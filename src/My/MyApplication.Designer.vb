@@ -17,7 +17,7 @@ Namespace My
         
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()>  _
         Protected Overrides Sub OnCreateMainForm()
-            Me.MainForm = Global.VFD_Controller.frmGroupCtrl
+            Me.MainForm = Global.VFD_Controller.Form1
         End Sub
     End Class
 End Namespace
