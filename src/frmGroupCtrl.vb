@@ -65,6 +65,8 @@ Public Class frmGroupCtrl
         ' writes would throw cross-thread exceptions.
         Control.CheckForIllegalCrossThreadCalls = False
         clientThread1 = New Thread(New ThreadStart(AddressOf Me.ThreadPacket1))
+        ' A background thread, so that the process ends when Form1 closes while this window is open.
+        clientThread1.IsBackground = True
 
         Try
 

@@ -1,5 +1,7 @@
 Imports System.Runtime.ExceptionServices
 
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Runs a test on a thread of its own, as the program's UI thread, where the program's default form
 ''' instances (My.Forms) are new; and answers the dialogs that the forms open.
