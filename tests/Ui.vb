@@ -46,6 +46,7 @@ Module Ui
                                          Next
                                      End Try
                                  End Sub)
+        thread.IsBackground = True
         thread.SetApartmentState(ApartmentState.STA)
         thread.Start()
         Assert.True(thread.Join(60000), "the test did not end within a minute")
