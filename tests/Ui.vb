@@ -44,6 +44,12 @@ Module Ui
                                          For Each open As Form In Application.OpenForms.Cast(Of Form).ToList()
                                              open.Close()
                                          Next
+                                         ' Hidden dialogs too, on this thread, but not the list that outlives them.
+                                         frmGroupSettings.lstNoOfV.Parent = Nothing
+                                         For Each field As Reflection.FieldInfo In GetType(VFD_Controller.My.MyProject.MyForms).GetFields()
+                                             Dim form As Form = TryCast(field.GetValue(Forms), Form)
+                                             If form IsNot Nothing Then form.Dispose()
+                                         Next
                                      End Try
                                  End Sub)
         thread.IsBackground = True
