@@ -13,26 +13,27 @@ Public Class frmGroupCtrl
     Dim noofVFD As Integer
     Public flag As Integer
     ''' <summary>
-    ''' Only gauges and buttons 1 and 2 are assigned in this class.
+    ''' Every slot holds a gauge or a button from the start, so that Form1's writes always land.
+    ''' Load puts this window's gauges and buttons 1 and 2 in slots 1 and 2.
     ''' </summary>
-    Public Shared OutAquaGuage1 As AquaControls.AquaGauge
-    Public Shared OutAquaGuage2 As AquaControls.AquaGauge
-    Public Shared OutAquaGuage3 As AquaControls.AquaGauge
-    Public Shared OutAquaGuage4 As AquaControls.AquaGauge
-    Public Shared OutAquaGuage5 As AquaControls.AquaGauge
-    Public Shared OutAquaGuage6 As AquaControls.AquaGauge
-    Public Shared btnRun1 As Button
-    Public Shared btnRun2 As Button
-    Public Shared btnRun3 As Button
-    Public Shared btnRun4 As Button
-    Public Shared btnRun5 As Button
-    Public Shared btnRun6 As Button
-    Public Shared btnStop1 As Button
-    Public Shared btnStop2 As Button
-    Public Shared btnStop3 As Button
-    Public Shared btnStop4 As Button
-    Public Shared btnStop5 As Button
-    Public Shared btnStop6 As Button
+    Public Shared OutAquaGuage1 As New AquaControls.AquaGauge
+    Public Shared OutAquaGuage2 As New AquaControls.AquaGauge
+    Public Shared OutAquaGuage3 As New AquaControls.AquaGauge
+    Public Shared OutAquaGuage4 As New AquaControls.AquaGauge
+    Public Shared OutAquaGuage5 As New AquaControls.AquaGauge
+    Public Shared OutAquaGuage6 As New AquaControls.AquaGauge
+    Public Shared btnRun1 As New Button
+    Public Shared btnRun2 As New Button
+    Public Shared btnRun3 As New Button
+    Public Shared btnRun4 As New Button
+    Public Shared btnRun5 As New Button
+    Public Shared btnRun6 As New Button
+    Public Shared btnStop1 As New Button
+    Public Shared btnStop2 As New Button
+    Public Shared btnStop3 As New Button
+    Public Shared btnStop4 As New Button
+    Public Shared btnStop5 As New Button
+    Public Shared btnStop6 As New Button
     Dim udpClient As UdpClient
     Dim CMD_FLAG As Byte = &H23
 

@@ -11,4 +11,40 @@ Public Class OverviewTests
                    Assert.True(overview.IsDisposed)
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub ThreeMissesInARowOfADriveFlagItsGroupAndAPresentBitClearsIt()
+        Ui.Run(Sub()
+                   Dim overview As Form1 = Forms.Form1
+                   overview.Show()
+                   Assert.True(WaitFor(Function() overview.statusG1.BackColor = Color.GreenYellow))
+                   Send("127.0.0.2", "24VAI,5000,2500,0,0,0,0,1,1")
+                   Send("127.0.0.2", "24VAI,5000,2500,0,0,0,0,1,1")
+                   Assert.False(WaitFor(Function() overview.statusG1.BackColor = Color.Tomato, 1500))
+                   Send("127.0.0.2", "24VAI,5000,2500,0,0,0,0,1,1")
+                   Assert.True(WaitFor(Function() overview.statusG1.BackColor = Color.Tomato))
+                   Assert.Equal(Color.Coral, frmGroupCtrl.OutAquaGuage2.BackColor)
+                   Assert.Equal(Color.Snow, frmGroupCtrl.btnRun2.BackColor)
+
+                   Send("127.0.0.2", "24VAI,5000,2500,0,0,0,0,3,3")
+                   Assert.True(WaitFor(Function() overview.statusG1.BackColor = Color.GreenYellow))
+                   Assert.Equal(Color.SeaShell, frmGroupCtrl.OutAquaGuage2.BackColor)
+                   Assert.Equal(25.0F, frmGroupCtrl.OutAquaGuage2.Value)
+                   Assert.Equal(Color.Snow, frmGroupCtrl.btnRun2.BackColor)
+                   Send("127.0.0.2", "24VAI,5000,2500,0,0,0,0,3,3")
+                   Assert.True(WaitFor(Function() frmGroupCtrl.btnRun2.BackColor = Color.YellowGreen))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AMalformedDrivePacketIsDroppedAndTheReceiveLoopGoesOn()
+        Ui.Run(Sub()
+                   Forms.Form1.Show()
+                   Send("127.0.0.2", "24VAI,1234,0,0,0,0,0,3,3")
+                   Send("127.0.0.2", "24VAI,1,2")
+                   Send("127.0.0.2", "11GDV,5")
+                   Assert.True(WaitFor(Function() Equals(frmGroupSettings.lstNoOfV.SelectedItem, 5S)))
+                   Assert.Equal(12.34F, frmGroupCtrl.OutAquaGuage1.Value)
+               End Sub)
+    End Sub
 End Class
