@@ -31,32 +31,26 @@ Public Class GroupSettingsTests
                    Dim group As frmGroupCtrl = Forms.frmGroupCtrl
                    Assert.Equal("Group2 Control", group.Text)
                    Dim steps As New List(Of String)
-                   Try
-                       OnFrequencyForm(group, Sub(form)
-                                                  form.txtFreqV1.Text = "45"
-                                                  form.txtFreqV2.Text = "61"
-                                                  form.txtpasswordbox.Text = "CHANGE_ME_PASSWORD"
-                                                  steps.Add(Answer(form.btnSetFreq) & " " & Settings.G2V1Freq)
-                                                  form.txtFreqV2.Text = "50.5"
-                                                  form.txtpasswordbox.Text = "CHANGE_ME_PASSWORD!"
-                                                  steps.Add(Answer(form.btnSetFreq) & " " & Settings.G2V1Freq)
-                                                  form.txtpasswordbox.Text = "CHANGE_ME_PASSWORD"
-                                                  steps.Add(Answer(form.btnSetFreq) & " " & Settings.G2V1Freq)
-                                              End Sub)
-                       Assert.Equal({"Error! 0", "Error 0", "Info! 45"}, steps)
-                       Settings.Reload()
-                       Assert.Equal({45.0, 50.5, 0.0}, {Settings.G2V1Freq, Settings.G2V2Freq, Settings.G1V1Freq})
+                   OnFrequencyForm(group, Sub(form)
+                                              form.txtFreqV1.Text = "45"
+                                              form.txtFreqV2.Text = "61"
+                                              form.txtpasswordbox.Text = "CHANGE_ME_PASSWORD"
+                                              steps.Add(Answer(form.btnSetFreq) & " " & Settings.G2V1Freq)
+                                              form.txtFreqV2.Text = "50.5"
+                                              form.txtpasswordbox.Text = "CHANGE_ME_PASSWORD!"
+                                              steps.Add(Answer(form.btnSetFreq) & " " & Settings.G2V1Freq)
+                                              form.txtpasswordbox.Text = "CHANGE_ME_PASSWORD"
+                                              steps.Add(Answer(form.btnSetFreq) & " " & Settings.G2V1Freq)
+                                          End Sub)
+                   Assert.Equal({"Error! 0", "Error 0", "Info! 45"}, steps)
+                   Settings.Reload()
+                   Assert.Equal({45.0, 50.5, 0.0}, {Settings.G2V1Freq, Settings.G2V2Freq, Settings.G1V1Freq})
 
-                       Click(overview.VFD1)
-                       OnFrequencyForm(Forms.frmGroupCtrl, Sub(form) steps.Add(form.txtFreqV1.Text))
-                       Click(overview.VFD2)
-                       OnFrequencyForm(Forms.frmGroupCtrl, Sub(form) steps.Add(form.txtFreqV1.Text & " " & form.txtFreqV2.Text))
-                       Assert.Equal({"0", "45 50.5"}, steps.Skip(3))
-                   Finally
-                       Settings.G2V1Freq = 0
-                       Settings.G2V2Freq = 0
-                       Settings.Save()
-                   End Try
+                   Click(overview.VFD1)
+                   OnFrequencyForm(Forms.frmGroupCtrl, Sub(form) steps.Add(form.txtFreqV1.Text))
+                   Click(overview.VFD2)
+                   OnFrequencyForm(Forms.frmGroupCtrl, Sub(form) steps.Add(form.txtFreqV1.Text & " " & form.txtFreqV2.Text))
+                   Assert.Equal({"0", "45 50.5"}, steps.Skip(3))
                End Sub)
     End Sub
 End Class

@@ -22,9 +22,9 @@ Public Class GroupWindowTests
         Return System.Text.Encoding.ASCII.GetBytes(payload).Concat({checksum, CByte(&H23)}).ToArray()
     End Function
 
-    Private Shared Function OpenGroup1(ByVal overview As Form1) As frmGroupCtrl
-        overview.Show()
-        Click(overview.VFD1)
+    Private Shared Function OpenGroup1() As frmGroupCtrl
+        Forms.Form1.Show()
+        Click(Forms.Form1.VFD1)
         Assert.Equal("Group1 Control", Forms.frmGroupCtrl.Text)
         Return Forms.frmGroupCtrl
     End Function
@@ -33,7 +33,7 @@ Public Class GroupWindowTests
     Public Sub TheGroupWindowPollsAndCommandsItsGroupMasterInChecksummedFrames()
         Ui.Run(Sub()
                    Using master As UdpClient = GroupMaster()
-                       Dim group As frmGroupCtrl = OpenGroup1(Forms.Form1)
+                       Dim group As frmGroupCtrl = OpenGroup1()
                        Assert.Equal(Frame("24VAInfo", 137), NextFrame(master, poll:=True))
                        group.btnRunV1.PerformClick()
                        Assert.Equal(Frame("11V1R", 59), NextFrame(master))
@@ -57,7 +57,7 @@ Public Class GroupWindowTests
     Public Sub TheDialsShowTheReplyAndTurnCoralAfterThreeReportsOfALinkDown()
         Ui.Run(Sub()
                    Using master As UdpClient = GroupMaster()
-                       Dim group As frmGroupCtrl = OpenGroup1(Forms.Form1)
+                       Dim group As frmGroupCtrl = OpenGroup1()
                        Dim window As New IPEndPoint(IPAddress.Loopback, Settings.UDPPort)
                        Dim reply = Sub(text As String) master.Send(System.Text.Encoding.ASCII.GetBytes(text), text.Length, window)
 

@@ -11,10 +11,13 @@ Module Ui
     ''' <summary>
     ''' Mono's settings provider reads the config of the program's entry assembly, which a test run
     ''' lacks, so the values of this project's app.config are put in My.Settings here, over the
-    ''' defaults, after anything an earlier run saved is reset.
+    ''' defaults. Every setting starts at its default first, whatever an earlier run saved: Mono's
+    ''' Reset reloads the saved values.
     ''' </summary>
     Sub New()
-        Settings.Reset()
+        For Each setting As System.Configuration.SettingsProperty In Settings.Properties
+            Settings(setting.Name) = Convert.ChangeType(setting.DefaultValue, setting.PropertyType)
+        Next
         Dim section As System.Configuration.ClientSettingsSection = System.Configuration.ConfigurationManager.GetSection("applicationSettings/VFD_Controller.My.MySettings")
         For Each element As System.Configuration.SettingElement In section.Settings
             Settings(element.Name) = Convert.ChangeType(element.Value.ValueXml.InnerText, Settings.Properties(element.Name).PropertyType)
