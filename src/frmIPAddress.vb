@@ -2,6 +2,12 @@ Public Class frmIPAddress
 
     Private Sub btnChangeIP_Click(sender As Object, e As EventArgs) Handles btnChangeIP.Click
         If txtIPpass.Text = "CHANGE_ME_PASSWORD" Then
+            ' The port is read first, so that nothing changes unless it is a whole number.
+            Dim udpPort As Integer
+            If Not Integer.TryParse(txtPort.Text, udpPort) Then
+                MessageBox.Show("Port Error", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Return
+            End If
             My.Settings.IPG1 = txtG1IP.Text
             My.Settings.IPG2 = txtG2IP.Text
             My.Settings.IPG3 = txtG3IP.Text
@@ -9,9 +15,7 @@ Public Class frmIPAddress
             My.Settings.IPG5 = txtG5IP.Text
             My.Settings.IPG6 = txtG6IP.Text
             My.Settings.IPG7 = txtG7IP.Text
-            ' CInt throws if the port text is not a whole number, so Save is never reached and
-            ' nothing is written to disk.
-            My.Settings.UDPPort = CInt(txtPort.Text)
+            My.Settings.UDPPort = udpPort
             My.Settings.Save()
             MessageBox.Show("Saved IP Address for Groups. You need to restart the GUI to enable the changes", "Info", MessageBoxButtons.OK, MessageBoxIcon.Information)
             ' Only the main screen's labels change now; the saved addresses take effect after a
@@ -31,8 +35,7 @@ Public Class frmIPAddress
     End Sub
 
     ''' <summary>
-    ''' Loaded settings replace the designer's default addresses; the port box keeps its designer
-    ''' value.
+    ''' Loaded settings replace the designer's default addresses and port.
     ''' </summary>
     Private Sub frmIPAddress_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         txtG1IP.Text = My.Settings.IPG1
@@ -42,5 +45,6 @@ Public Class frmIPAddress
         txtG5IP.Text = My.Settings.IPG5
         txtG6IP.Text = My.Settings.IPG6
         txtG7IP.Text = My.Settings.IPG7
+        txtPort.Text = My.Settings.UDPPort.ToString
     End Sub
 End Class

@@ -9,16 +9,20 @@ Public Class IpAddressTests
                    Dim dialog As frmIPAddress = Forms.frmIPAddress
                    Assert.True(WaitFor(Function() dialog.Visible))
                    Assert.Equal("127.0.0.2", dialog.txtG1IP.Text)
+                   Assert.Equal("29371", dialog.txtPort.Text)
                    dialog.txtG1IP.Text = "127.0.0.12"
-                   dialog.txtPort.Text = "29372"
 
                    dialog.txtIPpass.Text = "change_me_password"
                    Assert.Equal("Error", Answer(dialog.btnChangeIP))
                    Assert.Equal("", dialog.txtIPpass.Text)
+                   dialog.txtPort.Text = ""
+                   dialog.txtIPpass.Text = "CHANGE_ME_PASSWORD"
+                   Assert.Equal("Error", Answer(dialog.btnChangeIP))
                    Assert.Equal("127.0.0.2", Settings.IPG1)
                    Assert.Equal("127.0.0.2", overview.lblG1IP.Text)
 
                    Try
+                       dialog.txtPort.Text = "29372"
                        dialog.txtIPpass.Text = "CHANGE_ME_PASSWORD"
                        Assert.Equal("Info", Answer(dialog.btnChangeIP))
                        Assert.True(dialog.IsDisposed)
