@@ -11,15 +11,17 @@ Public Class frmSetFrequency
         If txtpasswordbox.Text = "CHANGE_ME_PASSWORD" Then
             Dim f1, f2, f3, f4, f5, f6, f7, f8 As Double
             ' Val reads only the leading numeric part and accepts only a period as the decimal
-            ' separator. Empty text becomes 0, "45Hz" becomes 45, and "abc" becomes 0.
-            f1 = Val(txtFreqV1.Text)
-            f2 = Val(txtFreqV2.Text)
-            f3 = Val(txtFreqV3.Text)
-            f4 = Val(txtFreqV4.Text)
-            f5 = Val(txtFreqV5.Text)
-            f6 = Val(txtFreqV6.Text)
-            f7 = Val(txtFreqV7.Text)
-            f8 = Val(txtFreqV8.Text)
+            ' separator, so the machine's separator, which Load writes, is turned into one first.
+            ' Empty text becomes 0, "45Hz" becomes 45, and "abc" becomes 0.
+            Dim separator As String = Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator
+            f1 = Val(txtFreqV1.Text.Replace(separator, "."))
+            f2 = Val(txtFreqV2.Text.Replace(separator, "."))
+            f3 = Val(txtFreqV3.Text.Replace(separator, "."))
+            f4 = Val(txtFreqV4.Text.Replace(separator, "."))
+            f5 = Val(txtFreqV5.Text.Replace(separator, "."))
+            f6 = Val(txtFreqV6.Text.Replace(separator, "."))
+            f7 = Val(txtFreqV7.Text.Replace(separator, "."))
+            f8 = Val(txtFreqV8.Text.Replace(separator, "."))
 
             ' Exactly 60 is accepted. Nothing is written unless all eight pass, so one value of
             ' 60.5 rejects the whole group. Hidden boxes still count; they hold whatever Load put

@@ -48,9 +48,16 @@ Public Class GroupSettingsTests
 
                    Click(overview.VFD1)
                    OnFrequencyForm(Forms.frmGroupCtrl, Sub(form) steps.Add(form.txtFreqV1.Text))
+                   ' With a comma as the decimal separator, a saved fraction shows with it and is saved again unchanged.
+                   Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
                    Click(overview.VFD2)
-                   OnFrequencyForm(Forms.frmGroupCtrl, Sub(form) steps.Add(form.txtFreqV1.Text & " " & form.txtFreqV2.Text))
-                   Assert.Equal({"0", "45 50.5"}, steps.Skip(3))
+                   OnFrequencyForm(Forms.frmGroupCtrl, Sub(form)
+                                                           steps.Add(form.txtFreqV1.Text & " " & form.txtFreqV2.Text)
+                                                           form.txtpasswordbox.Text = "CHANGE_ME_PASSWORD"
+                                                           Answer(form.btnSetFreq)
+                                                       End Sub)
+                   Assert.Equal({"0", "45 50,5"}, steps.Skip(3))
+                   Assert.Equal(50.5, Settings.G2V2Freq)
                End Sub)
     End Sub
 End Class
