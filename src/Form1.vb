@@ -31,6 +31,11 @@ Public Class Form1
     Public RemoteIpEndPoint As New IPEndPoint(IPAddress.Any, 0)
     'checking no of VFD's connected in each group
     Private ConnFailFlag() As Short = {0, 0, 0, 0, 0, 0}
+    ''' <summary>
+    ''' One row of miss counters per group, indexed by jvar. ConnFailFlag is pointed at the row of
+    ''' the group whose packet is being handled.
+    ''' </summary>
+    Private GroupConnFailFlags()() As Short = {New Short(5) {}, New Short(5) {}, New Short(5) {}, New Short(5) {}, New Short(5) {}, New Short(5) {}, New Short(5) {}}
 
     ''' <summary>
     ''' One slot per group, indexed by jvar (0 for group 1 up to 6 for group 7). A 1 means some
@@ -43,8 +48,7 @@ Public Class Form1
 
     ''' <summary>
     ''' Runs on its own thread and handles "11ADVRC#", "11GDV," and "24VAI," packets, ignoring
-    ''' anything else. ConnFailFlag holds one miss counter per drive position, shared by all groups
-    ''' rather than kept per group.
+    ''' anything else. ConnFailFlag holds one miss counter per drive position of the sending group.
     ''' </summary>
     Public Sub ThreadPacket()
 
@@ -88,7 +92,7 @@ Public Class Form1
                     frmGroupCtrl.OutAquaGuage6.Value = Convert.ToInt16(temp3(6)) / 100
 
                     ' A sender matching none of the seven IPs leaves var and jvar at 0. Only drive
-                    ' 1 is then tracked, and the result lands on group 1's flag.
+                    ' 1 is then tracked, and the result lands on group 1's counters and flag.
                     Dim var As Short, jvar As Short
                     If IPtext = My.Settings.IPG1 Then
                         var = My.Settings.NoOfVFDG1
@@ -112,6 +116,7 @@ Public Class Form1
                         var = My.Settings.NoOfVFDG7
                         jvar = 6
                     End If
+                    ConnFailFlag = GroupConnFailFlags(jvar)
                     ' Field 7 is a presence mask read from the right. Position 8 is drive 1 and
                     ' position 3 is drive 6; positions 1 and 2 are read but not used. Example: 5
                     ' gives "00000101", so drives 1 and 3 are present and drive 2 is absent. Only

@@ -18,8 +18,11 @@ Public Class OverviewTests
                    Dim overview As Form1 = Forms.Form1
                    overview.Show()
                    Assert.True(WaitFor(Function() overview.statusG1.BackColor = Color.GreenYellow))
+                   ' Group 2's drives all report in between, and do not count against group 1's.
                    Send("127.0.0.2", "24VAI,5000,2500,0,0,0,0,1,1")
+                   Send("127.0.0.3", "24VAI,0,0,0,0,0,0,3,3")
                    Send("127.0.0.2", "24VAI,5000,2500,0,0,0,0,1,1")
+                   Send("127.0.0.3", "24VAI,0,0,0,0,0,0,3,3")
                    Assert.False(WaitFor(Function() overview.statusG1.BackColor = Color.Tomato, 1500))
                    Send("127.0.0.2", "24VAI,5000,2500,0,0,0,0,1,1")
                    Assert.True(WaitFor(Function() overview.statusG1.BackColor = Color.Tomato))
