@@ -438,7 +438,7 @@ Public Class Form1
             Try
                 x = My.Computer.Network.Ping(My.Settings.IPG1)
             Catch ex As Exception
-
+                x = False
             End Try
 
             ' Reachable with no group flag shows GreenYellow, reachable with a flag shows Tomato,
@@ -458,7 +458,7 @@ Public Class Form1
             Try
                 x = My.Computer.Network.Ping(My.Settings.IPG2)
             Catch ex As Exception
-
+                x = False
             End Try
 
             If (x = True) Then
@@ -476,7 +476,7 @@ Public Class Form1
             Try
                 x = My.Computer.Network.Ping(My.Settings.IPG3)
             Catch ex As Exception
-
+                x = False
             End Try
 
             If (x = True) Then
@@ -494,7 +494,7 @@ Public Class Form1
             Try
                 x = My.Computer.Network.Ping(My.Settings.IPG4)
             Catch ex As Exception
-
+                x = False
             End Try
 
             If (x = True) Then
@@ -512,7 +512,7 @@ Public Class Form1
             Try
                 x = My.Computer.Network.Ping(My.Settings.IPG5)
             Catch ex As Exception
-
+                x = False
             End Try
 
             If (x = True) Then
@@ -530,7 +530,7 @@ Public Class Form1
             Try
                 x = My.Computer.Network.Ping(My.Settings.IPG6)
             Catch ex As Exception
-
+                x = False
             End Try
 
             If (x = True) Then
@@ -548,7 +548,7 @@ Public Class Form1
             Try
                 x = My.Computer.Network.Ping(My.Settings.IPG7)
             Catch ex As Exception
-
+                x = False
             End Try
 
             If (x = True) Then
