@@ -54,13 +54,19 @@ Public Class Form1
 
         'while loop start
         Try
-            ' The Try surrounds the whole loop, so any exception, including one from a closed
-            ' socket, ends the thread.
+            ' The Try surrounds the whole loop, so any other exception, including the one from a
+            ' closed socket, ends the thread.
             While (flag = 1)
 
                 ' Blocks until a datagram arrives and overwrites RemoteIpEndPoint with its sender,
-                ' which the IP matching below relies on.
-                Dim data As Byte() = udpClient.Receive(RemoteIpEndPoint)
+                ' which the IP matching below relies on. A receive error, such as a reset reported
+                ' for an earlier send, is skipped.
+                Dim data As Byte()
+                Try
+                    data = udpClient.Receive(RemoteIpEndPoint)
+                Catch ex As SocketException
+                    Continue While
+                End Try
                 ' Matched as text against the IPG settings. Those settings must hold the dotted
                 ' form IPAddress.ToString produces, with no spaces or leading zeros.
                 Dim IPtext As String = RemoteIpEndPoint.Address.ToString

@@ -92,9 +92,14 @@ Public Class frmGroupCtrl
             Dim strTEST21 As String
             Dim mystring As String
             While True
-                ' This call blocks until a packet arrives. Any exception, including the one from
+                ' This call blocks until a packet arrives. A receive error, such as a reset reported
+                ' for an earlier send, is skipped; any other exception, including the one from
                 ' closing the socket, leaves the loop, and polling display stops for good.
-                a = udpClient.Receive(RemoteIpEndPoint)
+                Try
+                    a = udpClient.Receive(RemoteIpEndPoint)
+                Catch ex As SocketException
+                    Continue While
+                End Try
                 RemoteIPAddress = RemoteIpEndPoint.Address.ToString()
                 strTEST21 = Encoding.ASCII.GetString(a)
                 If strTEST21.StartsWith("24VAI,") Then
