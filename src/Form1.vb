@@ -74,6 +74,8 @@ Public Class Form1
                 'Convert Byte array to String with ASCII
                 Dim receivedtext As String = Encoding.ASCII.GetString(data)
 
+                ' Handled on the UI thread, which owns the controls that a packet sets.
+                Me.Invoke(New MethodInvoker(Sub()
                 ' Case-insensitive and whole-packet, so no trailing bytes are allowed. The other
                 ' tags are matched as case-sensitive prefixes.
                 If StrComp(receivedtext, "11ADVRC#", CompareMethod.Text) = 0 Then
@@ -81,13 +83,13 @@ Public Class Form1
 
                 ElseIf receivedtext.StartsWith("11GDV,") Then
                     temp3 = Split(receivedtext, ",")
-                    If Not FieldsAreShort(temp3, 1, 1) Then Continue While
+                    If Not FieldsAreShort(temp3, 1, 1) Then Return
                     frmGroupSettings.lstNoOfV.SelectedItem = Convert.ToInt16(temp3(1))
                 ElseIf receivedtext.StartsWith("24VAI,") Then 'Aqua guage command pckt
                     temp3 = Split(receivedtext, ",")
                     ' Fields 1 to 7 must exist and parse. Field 8 is checked only when run/stop
                     ' bits are read.
-                    If Not FieldsAreShort(temp3, 1, 7) Then Continue While
+                    If Not FieldsAreShort(temp3, 1, 7) Then Return
                     ' "/" yields a Double, so a raw 1234 shows as 12.34. Negative raw values are
                     ' accepted.
                     frmGroupCtrl.OutAquaGuage1.Value = Convert.ToInt16(temp3(1)) / 100
@@ -254,7 +256,7 @@ Public Class Form1
                     Else 'else actual starts
                         ' Reached only when no counter is at 3, so dropping the packet here skips
                         ' the end-of-packet step and leaves the group flag at 0.
-                        If Not FieldsAreShort(temp3, 8, 8) Then Continue While
+                        If Not FieldsAreShort(temp3, 8, 8) Then Return
                         ' Field 8 uses the same positions. A 1 means running (run button green,
                         ' stop blank); a 0 means stopped (stop button orange, run blank). Example:
                         ' 3 gives "00000011", so drives 1 and 2 are running.
@@ -334,6 +336,7 @@ Public Class Form1
                         End If
                     End If
                 End If
+                End Sub))
             End While
         Catch ex As Exception
 
@@ -448,7 +451,9 @@ Public Class Form1
             End Try
 
             ' Reachable with no group flag shows GreenYellow, reachable with a flag shows Tomato,
-            ' and unreachable shows PapayaWhip. The flag is written by the receive thread.
+            ' and unreachable shows PapayaWhip. The flag is written by the receive thread. The
+            ' panels are coloured on the UI thread, which owns them.
+            Me.Invoke(New MethodInvoker(Sub()
             If (x = True) Then
                 If GRPErrorFLG(0) = 0 Then
                     statusG1.BackColor = Color.GreenYellow
@@ -460,6 +465,7 @@ Public Class Form1
 
                 statusG1.BackColor = Color.PapayaWhip
             End If
+            End Sub))
 
             Try
                 x = My.Computer.Network.Ping(My.Settings.IPG2)
@@ -467,6 +473,7 @@ Public Class Form1
                 x = False
             End Try
 
+            Me.Invoke(New MethodInvoker(Sub()
             If (x = True) Then
                 If GRPErrorFLG(1) = 0 Then
                     statusG2.BackColor = Color.GreenYellow
@@ -478,6 +485,7 @@ Public Class Form1
 
                 statusG2.BackColor = Color.PapayaWhip
             End If
+            End Sub))
 
             Try
                 x = My.Computer.Network.Ping(My.Settings.IPG3)
@@ -485,6 +493,7 @@ Public Class Form1
                 x = False
             End Try
 
+            Me.Invoke(New MethodInvoker(Sub()
             If (x = True) Then
                 If GRPErrorFLG(2) = 0 Then
                     statusG3.BackColor = Color.GreenYellow
@@ -496,6 +505,7 @@ Public Class Form1
 
                 statusG3.BackColor = Color.PapayaWhip
             End If
+            End Sub))
 
             Try
                 x = My.Computer.Network.Ping(My.Settings.IPG4)
@@ -503,6 +513,7 @@ Public Class Form1
                 x = False
             End Try
 
+            Me.Invoke(New MethodInvoker(Sub()
             If (x = True) Then
                 If GRPErrorFLG(3) = 0 Then
                     statusG4.BackColor = Color.GreenYellow
@@ -514,6 +525,7 @@ Public Class Form1
 
                 statusG4.BackColor = Color.PapayaWhip
             End If
+            End Sub))
 
             Try
                 x = My.Computer.Network.Ping(My.Settings.IPG5)
@@ -521,6 +533,7 @@ Public Class Form1
                 x = False
             End Try
 
+            Me.Invoke(New MethodInvoker(Sub()
             If (x = True) Then
                 If GRPErrorFLG(4) = 0 Then
                     statusG5.BackColor = Color.GreenYellow
@@ -532,6 +545,7 @@ Public Class Form1
 
                 statusG5.BackColor = Color.PapayaWhip
             End If
+            End Sub))
 
             Try
                 x = My.Computer.Network.Ping(My.Settings.IPG6)
@@ -539,6 +553,7 @@ Public Class Form1
                 x = False
             End Try
 
+            Me.Invoke(New MethodInvoker(Sub()
             If (x = True) Then
                 If GRPErrorFLG(5) = 0 Then
                     statusG6.BackColor = Color.GreenYellow
@@ -550,6 +565,7 @@ Public Class Form1
 
                 statusG6.BackColor = Color.PapayaWhip
             End If
+            End Sub))
 
             Try
                 x = My.Computer.Network.Ping(My.Settings.IPG7)
@@ -557,6 +573,7 @@ Public Class Form1
                 x = False
             End Try
 
+            Me.Invoke(New MethodInvoker(Sub()
             If (x = True) Then
                 If GRPErrorFLG(6) = 0 Then
                     statusG7.BackColor = Color.GreenYellow
@@ -568,6 +585,7 @@ Public Class Form1
 
                 statusG7.BackColor = Color.PapayaWhip
             End If
+            End Sub))
         End While
 
     End Sub
@@ -584,9 +602,6 @@ Public Class Form1
         lblG6IP.Text = My.Settings.IPG6
         lblG7IP.Text = My.Settings.IPG7
 
-        ' Set before either thread starts, because both threads write control properties directly.
-        ' With the check on, those writes throw when run under the debugger.
-        Control.CheckForIllegalCrossThreadCalls = False
         clientThread = New Threading.Thread(AddressOf ThreadPacket)
         PingThread = New Threading.Thread(AddressOf ThreadPing)
         Try

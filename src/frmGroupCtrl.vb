@@ -62,9 +62,6 @@ Public Class frmGroupCtrl
         grpV1.Enabled = True
         grpV2.Enabled = True
 
-        ' The receive thread sets dial and button properties directly. Without this line those
-        ' writes would throw cross-thread exceptions.
-        Control.CheckForIllegalCrossThreadCalls = False
         clientThread1 = New Thread(New ThreadStart(AddressOf Me.ThreadPacket1))
         ' A background thread, so that the process ends when Form1 closes while this window is open.
         clientThread1.IsBackground = True
@@ -102,6 +99,8 @@ Public Class frmGroupCtrl
                 End Try
                 RemoteIPAddress = RemoteIpEndPoint.Address.ToString()
                 strTEST21 = Encoding.ASCII.GetString(a)
+                ' Handled on the UI thread, which owns the dials and buttons.
+                Me.Invoke(New MethodInvoker(Sub()
                 If strTEST21.StartsWith("24VAI,") Then
                     temp3 = Split(strTEST21, ",")
                     Dim freqV1 As Short
@@ -113,7 +112,7 @@ Public Class frmGroupCtrl
                         Not Short.TryParse(temp3(1), freqV1) OrElse _
                         Not Short.TryParse(temp3(2), freqV2) OrElse _
                         Not Short.TryParse(temp3(3), linkStatus) Then
-                        Continue While
+                        Return
                     End If
                     ' Frequencies arrive in hundredths, so 5000 shows as 50.00 on a dial scaled 0
                     ' to 60.
@@ -189,6 +188,7 @@ Public Class frmGroupCtrl
 
 
                 End If
+                End Sub))
             End While
 
         Catch ex As Exception

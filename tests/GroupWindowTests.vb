@@ -60,6 +60,8 @@ Public Class GroupWindowTests
                        Dim group As frmGroupCtrl = OpenGroup1()
                        Dim window As New IPEndPoint(IPAddress.Loopback, Settings.UDPPort)
                        Dim reply = Sub(text As String) master.Send(System.Text.Encoding.ASCII.GetBytes(text), text.Length, window)
+                       Dim writers As New HashSet(Of Thread)
+                       AddHandler group.DialV2.BackColorChanged, Sub() writers.Add(Thread.CurrentThread)
 
                        reply("24VAI,5000,2500,3")
                        Assert.True(WaitFor(Function() group.DialV1.Value = 50 AndAlso group.DialV2.Value = 25))
@@ -73,6 +75,7 @@ Public Class GroupWindowTests
                        Assert.Equal(Color.SeaShell, group.DialV1.BackColor)
                        reply("24VAI,0,0,3")
                        Assert.True(WaitFor(Function() group.DialV2.BackColor = Color.SeaShell))
+                       Assert.Equal({Thread.CurrentThread}, writers)
                    End Using
                End Sub)
     End Sub

@@ -18,6 +18,9 @@ Public Class OverviewTests
                    Dim overview As Form1 = Forms.Form1
                    overview.Show()
                    Assert.True(WaitFor(Function() overview.statusG1.BackColor = Color.GreenYellow))
+                   Dim writers As New HashSet(Of Thread)
+                   AddHandler overview.statusG1.BackColorChanged, Sub() writers.Add(Thread.CurrentThread)
+                   AddHandler frmGroupCtrl.OutAquaGuage2.BackColorChanged, Sub() writers.Add(Thread.CurrentThread)
                    ' Group 2's drives all report in between, and do not count against group 1's.
                    Send("127.0.0.2", "24VAI,5000,2500,0,0,0,0,1,1")
                    Send("127.0.0.3", "24VAI,0,0,0,0,0,0,3,3")
@@ -36,6 +39,7 @@ Public Class OverviewTests
                    Assert.Equal(Color.Snow, frmGroupCtrl.btnRun2.BackColor)
                    Send("127.0.0.2", "24VAI,5000,2500,0,0,0,0,3,3")
                    Assert.True(WaitFor(Function() frmGroupCtrl.btnRun2.BackColor = Color.YellowGreen))
+                   Assert.Equal({Thread.CurrentThread}, writers)
                End Sub)
     End Sub
 
