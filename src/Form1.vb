@@ -30,7 +30,7 @@ Public Class Form1
     Public Addvfd_flag As Boolean = False
     Public RemoteIpEndPoint As New IPEndPoint(IPAddress.Any, 0)
     'checking no of VFD's connected in each group
-    Private ConnFailFlag() As Short = {0, 0, 0, 0, 0, 0}
+    Private ConnFailFlag() As Short
     ''' <summary>
     ''' One row of miss counters per group, indexed by jvar. ConnFailFlag is pointed at the row of
     ''' the group whose packet is being handled.
