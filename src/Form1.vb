@@ -32,19 +32,19 @@ Public Class Form1
     'checking no of VFD's connected in each group
     Private ConnFailFlag() As Short
     ''' <summary>
-    ''' One row of miss counters per group, indexed by jvar. ConnFailFlag is pointed at the row of
-    ''' the group whose packet is being handled.
+    ''' One row of miss counters per group, indexed by groupIndex. ConnFailFlag is pointed at the
+    ''' row of the group whose packet is being handled.
     ''' </summary>
     Private GroupConnFailFlags()() As Short = {New Short(5) {}, New Short(5) {}, New Short(5) {}, New Short(5) {}, New Short(5) {}, New Short(5) {}, New Short(5) {}}
 
     ''' <summary>
-    ''' One slot per group, indexed by jvar (0 for group 1 up to 6 for group 7). A 1 means some
-    ''' drive reached three misses in a row.
+    ''' One slot per group, indexed by groupIndex (0 for group 1 up to 6 for group 7). A 1 means
+    ''' some drive reached three misses in a row.
     ''' </summary>
     Private GRPErrorFLG() As Short = {0, 0, 0, 0, 0, 0, 0} 'Error Flag for each group
 
     Private mychar As Char
-    Private temp3() As String
+    Private fields() As String
 
     ''' <summary>
     ''' Runs on its own thread and handles "11ADVRC#", "11GDV," and "24VAI," packets, ignoring
@@ -82,65 +82,66 @@ Public Class Form1
                     Addvfd_flag = True
 
                 ElseIf receivedtext.StartsWith("11GDV,") Then
-                    temp3 = Split(receivedtext, ",")
-                    If Not FieldsAreShort(temp3, 1, 1) Then Return
-                    frmGroupSettings.lstNoOfV.SelectedItem = Convert.ToInt16(temp3(1))
+                    fields = Split(receivedtext, ",")
+                    If Not FieldsAreShort(fields, 1, 1) Then Return
+                    frmGroupSettings.lstNoOfV.SelectedItem = Convert.ToInt16(fields(1))
                 ElseIf receivedtext.StartsWith("24VAI,") Then 'Aqua guage command pckt
-                    temp3 = Split(receivedtext, ",")
+                    fields = Split(receivedtext, ",")
                     ' Fields 1 to 7 must exist and parse. Field 8 is checked only when run/stop
                     ' bits are read.
-                    If Not FieldsAreShort(temp3, 1, 7) Then Return
+                    If Not FieldsAreShort(fields, 1, 7) Then Return
                     ' "/" yields a Double, so a raw 1234 shows as 12.34. Negative raw values are
                     ' accepted.
-                    frmGroupCtrl.OutAquaGuage1.Value = Convert.ToInt16(temp3(1)) / 100
-                    frmGroupCtrl.OutAquaGuage2.Value = Convert.ToInt16(temp3(2)) / 100
-                    frmGroupCtrl.OutAquaGuage3.Value = Convert.ToInt16(temp3(3)) / 100
-                    frmGroupCtrl.OutAquaGuage4.Value = Convert.ToInt16(temp3(4)) / 100
-                    frmGroupCtrl.OutAquaGuage5.Value = Convert.ToInt16(temp3(5)) / 100
-                    frmGroupCtrl.OutAquaGuage6.Value = Convert.ToInt16(temp3(6)) / 100
+                    frmGroupCtrl.OutAquaGuage1.Value = Convert.ToInt16(fields(1)) / 100
+                    frmGroupCtrl.OutAquaGuage2.Value = Convert.ToInt16(fields(2)) / 100
+                    frmGroupCtrl.OutAquaGuage3.Value = Convert.ToInt16(fields(3)) / 100
+                    frmGroupCtrl.OutAquaGuage4.Value = Convert.ToInt16(fields(4)) / 100
+                    frmGroupCtrl.OutAquaGuage5.Value = Convert.ToInt16(fields(5)) / 100
+                    frmGroupCtrl.OutAquaGuage6.Value = Convert.ToInt16(fields(6)) / 100
 
-                    ' A sender matching none of the seven IPs leaves var and jvar at 0. Only drive
-                    ' 1 is then tracked, and the result lands on group 1's counters and flag.
-                    Dim var As Short, jvar As Short
+                    ' A sender matching none of the seven IPs leaves vfdCount and groupIndex at 0.
+                    ' Only drive 1 is then tracked, and the result lands on group 1's counters and
+                    ' flag.
+                    Dim vfdCount As Short, groupIndex As Short
                     If IPtext = My.Settings.IPG1 Then
-                        var = My.Settings.NoOfVFDG1
-                        jvar = 0
+                        vfdCount = My.Settings.NoOfVFDG1
+                        groupIndex = 0
                     ElseIf IPtext = My.Settings.IPG2 Then
-                        var = My.Settings.NoOfVFDG2
-                        jvar = 1
+                        vfdCount = My.Settings.NoOfVFDG2
+                        groupIndex = 1
                     ElseIf IPtext = My.Settings.IPG3 Then
-                        var = My.Settings.NoOfVFDG3
-                        jvar = 2
+                        vfdCount = My.Settings.NoOfVFDG3
+                        groupIndex = 2
                     ElseIf IPtext = My.Settings.IPG4 Then
-                        var = My.Settings.NoOfVFDG4
-                        jvar = 3
+                        vfdCount = My.Settings.NoOfVFDG4
+                        groupIndex = 3
                     ElseIf IPtext = My.Settings.IPG5 Then
-                        var = My.Settings.NoOfVFDG5
-                        jvar = 4
+                        vfdCount = My.Settings.NoOfVFDG5
+                        groupIndex = 4
                     ElseIf IPtext = My.Settings.IPG6 Then
-                        var = My.Settings.NoOfVFDG6
-                        jvar = 5
+                        vfdCount = My.Settings.NoOfVFDG6
+                        groupIndex = 5
                     ElseIf IPtext = My.Settings.IPG7 Then
-                        var = My.Settings.NoOfVFDG7
-                        jvar = 6
+                        vfdCount = My.Settings.NoOfVFDG7
+                        groupIndex = 6
                     End If
-                    ConnFailFlag = GroupConnFailFlags(jvar)
+                    ConnFailFlag = GroupConnFailFlags(groupIndex)
                     ' Field 7 is a presence mask read from the right. Position 8 is drive 1 and
                     ' position 3 is drive 6; positions 1 and 2 are read but not used. Example: 5
                     ' gives "00000101", so drives 1 and 3 are present and drive 2 is absent. Only
                     ' 0 to 255 give exactly eight digits; other values give longer strings and
                     ' shift every position.
-                    Dim bin As String = Convert.ToString(Convert.ToInt16(temp3(7)), 2).PadLeft(8, "0")
-                    For ivar As Integer = 1 To 8
+                    Dim bin As String = Convert.ToString(Convert.ToInt16(fields(7)), 2).PadLeft(8, "0")
+                    For position As Integer = 1 To 8
 
-                        mychar = GetChar(bin, ivar)
+                        mychar = GetChar(bin, position)
                         ' Drive 1 has no count check, so it is always tracked, even for a count of
                         ' 0 or an unmatched sender.
-                        If mychar = "1" And ivar = 8 Then
+                        If mychar = "1" And position = 8 Then
                             frmGroupCtrl.OutAquaGuage1.BackColor = Color.SeaShell
                             frmGroupCtrl.OutAquaGuage1.DialColor = Color.YellowGreen
                             ConnFailFlag(0) = 0
-                        ElseIf ivar = 8 And mychar = "0" Then
+                        ElseIf position = 8 And mychar = "0" Then
                             ConnFailFlag(0) = ConnFailFlag(0) + 1
                             ' Testing for exactly 3 works because the end-of-packet step resets a
                             ' counter that reaches 3. The coral colour then stays until the
@@ -152,12 +153,12 @@ Public Class Form1
                         End If
                         ' Drives past the group's configured count are never touched, so their
                         ' counters keep whatever value they last had.
-                        If var > 1 Then
-                            If mychar = "1" And ivar = 7 Then
+                        If vfdCount > 1 Then
+                            If mychar = "1" And position = 7 Then
                                 frmGroupCtrl.OutAquaGuage2.BackColor = Color.SeaShell
                                 frmGroupCtrl.OutAquaGuage2.DialColor = Color.YellowGreen
                                 ConnFailFlag(1) = 0
-                            ElseIf mychar = "0" And ivar = 7 Then
+                            ElseIf mychar = "0" And position = 7 Then
                                 ConnFailFlag(1) = ConnFailFlag(1) + 1
                                 If (ConnFailFlag(1) = 3) Then
                                     frmGroupCtrl.OutAquaGuage2.BackColor = Color.Coral
@@ -166,12 +167,12 @@ Public Class Form1
                             End If
                         End If
 
-                        If var > 2 Then
-                            If mychar = "1" And ivar = 6 Then
+                        If vfdCount > 2 Then
+                            If mychar = "1" And position = 6 Then
                                 frmGroupCtrl.OutAquaGuage3.BackColor = Color.SeaShell
                                 frmGroupCtrl.OutAquaGuage3.DialColor = Color.YellowGreen
                                 ConnFailFlag(2) = 0
-                            ElseIf mychar = "0" And ivar = 6 Then
+                            ElseIf mychar = "0" And position = 6 Then
                                 ConnFailFlag(2) = ConnFailFlag(2) + 1
                                 If (ConnFailFlag(2) = 3) Then
                                     frmGroupCtrl.OutAquaGuage3.BackColor = Color.Coral
@@ -179,12 +180,12 @@ Public Class Form1
                                 End If
                             End If
                         End If
-                        If var > 3 Then
-                            If mychar = "1" And ivar = 5 Then
+                        If vfdCount > 3 Then
+                            If mychar = "1" And position = 5 Then
                                 frmGroupCtrl.OutAquaGuage4.BackColor = Color.SeaShell
                                 frmGroupCtrl.OutAquaGuage4.DialColor = Color.YellowGreen
                                 ConnFailFlag(3) = 0
-                            ElseIf mychar = "0" And ivar = 5 Then
+                            ElseIf mychar = "0" And position = 5 Then
                                 ConnFailFlag(3) = ConnFailFlag(3) + 1
                                 If (ConnFailFlag(3) = 3) Then
                                     frmGroupCtrl.OutAquaGuage4.BackColor = Color.Coral
@@ -193,12 +194,12 @@ Public Class Form1
                             End If
                         End If
 
-                        If var > 4 Then
-                            If mychar = "1" And ivar = 4 Then
+                        If vfdCount > 4 Then
+                            If mychar = "1" And position = 4 Then
                                 frmGroupCtrl.OutAquaGuage5.BackColor = Color.SeaShell
                                 frmGroupCtrl.OutAquaGuage5.DialColor = Color.YellowGreen
                                 ConnFailFlag(4) = 0
-                            ElseIf mychar = "0" And ivar = 4 Then
+                            ElseIf mychar = "0" And position = 4 Then
                                 ConnFailFlag(4) = ConnFailFlag(4) + 1
                                 If (ConnFailFlag(4) = 3) Then
                                     frmGroupCtrl.OutAquaGuage5.BackColor = Color.Coral
@@ -206,12 +207,12 @@ Public Class Form1
                                 End If
                             End If
                         End If
-                        If var > 5 Then
-                            If mychar = "1" And ivar = 3 Then
+                        If vfdCount > 5 Then
+                            If mychar = "1" And position = 3 Then
                                 frmGroupCtrl.OutAquaGuage6.BackColor = Color.SeaShell
                                 frmGroupCtrl.OutAquaGuage6.DialColor = Color.YellowGreen
                                 ConnFailFlag(5) = 0
-                            ElseIf mychar = "0" And ivar = 3 Then
+                            ElseIf mychar = "0" And position = 3 Then
                                 ConnFailFlag(5) = ConnFailFlag(5) + 1
                                 If (ConnFailFlag(5) = 3) Then
                                     frmGroupCtrl.OutAquaGuage6.BackColor = Color.Coral
@@ -222,13 +223,13 @@ Public Class Form1
 
                     Next
                     If ConnFailFlag(5) = 3 Or ConnFailFlag(4) = 3 Or ConnFailFlag(3) = 3 Or ConnFailFlag(2) = 3 Or ConnFailFlag(1) = 3 Or ConnFailFlag(0) = 3 Then
-                        GRPErrorFLG(jvar) = 1
+                        GRPErrorFLG(groupIndex) = 1
                     End If
 
                     ' While the group is flagged, whether by this packet or an earlier one,
                     ' run/stop bits are ignored. Only the buttons of drives at three misses are
                     ' blanked.
-                    If GRPErrorFLG(jvar) = 1 Then
+                    If GRPErrorFLG(groupIndex) = 1 Then
                         If ConnFailFlag(0) = 3 Then
                             frmGroupCtrl.btnRun1.BackColor = Color.Snow
                             frmGroupCtrl.btnStop1.BackColor = Color.Snow
@@ -256,61 +257,61 @@ Public Class Form1
                     Else 'else actual starts
                         ' Reached only when no counter is at 3, so dropping the packet here skips
                         ' the end-of-packet step and leaves the group flag at 0.
-                        If Not FieldsAreShort(temp3, 8, 8) Then Return
+                        If Not FieldsAreShort(fields, 8, 8) Then Return
                         ' Field 8 uses the same positions. A 1 means running (run button green,
                         ' stop blank); a 0 means stopped (stop button orange, run blank). Example:
                         ' 3 gives "00000011", so drives 1 and 2 are running.
-                        Dim bin2 As String = Convert.ToString(Convert.ToInt16(temp3(8)), 2).PadLeft(8, "0")
-                        For ivar As Integer = 1 To 8
-                            mychar = GetChar(bin2, ivar)
-                            If mychar = "1" And ivar = 8 Then
+                        Dim bin2 As String = Convert.ToString(Convert.ToInt16(fields(8)), 2).PadLeft(8, "0")
+                        For position As Integer = 1 To 8
+                            mychar = GetChar(bin2, position)
+                            If mychar = "1" And position = 8 Then
                                 frmGroupCtrl.btnRun1.BackColor = Color.YellowGreen
                                 frmGroupCtrl.btnStop1.BackColor = Color.Snow
-                            ElseIf ivar = 8 And mychar = "0" Then
+                            ElseIf position = 8 And mychar = "0" Then
                                 frmGroupCtrl.btnStop1.BackColor = Color.Orange
                                 frmGroupCtrl.btnRun1.BackColor = Color.Snow
                             End If
-                            If var > 1 Then
-                                If mychar = "1" And ivar = 7 Then
+                            If vfdCount > 1 Then
+                                If mychar = "1" And position = 7 Then
                                     frmGroupCtrl.btnRun2.BackColor = Color.YellowGreen
                                     frmGroupCtrl.btnStop2.BackColor = Color.Snow
-                                ElseIf mychar = "0" And ivar = 7 Then
+                                ElseIf mychar = "0" And position = 7 Then
                                     frmGroupCtrl.btnStop2.BackColor = Color.Orange
                                     frmGroupCtrl.btnRun2.BackColor = Color.Snow
                                 End If
                             End If
-                            If var > 2 Then
-                                If mychar = "1" And ivar = 6 Then
+                            If vfdCount > 2 Then
+                                If mychar = "1" And position = 6 Then
                                     frmGroupCtrl.btnRun3.BackColor = Color.YellowGreen
                                     frmGroupCtrl.btnStop3.BackColor = Color.Snow
-                                ElseIf mychar = "0" And ivar = 6 Then
+                                ElseIf mychar = "0" And position = 6 Then
                                     frmGroupCtrl.btnStop3.BackColor = Color.Orange
                                     frmGroupCtrl.btnRun3.BackColor = Color.Snow
                                 End If
                             End If
-                            If var > 3 Then
-                                If mychar = "1" And ivar = 5 Then
+                            If vfdCount > 3 Then
+                                If mychar = "1" And position = 5 Then
                                     frmGroupCtrl.btnRun4.BackColor = Color.YellowGreen
                                     frmGroupCtrl.btnStop4.BackColor = Color.Snow
-                                ElseIf mychar = "0" And ivar = 5 Then
+                                ElseIf mychar = "0" And position = 5 Then
                                     frmGroupCtrl.btnStop4.BackColor = Color.Orange
                                     frmGroupCtrl.btnRun4.BackColor = Color.Snow
                                 End If
                             End If
-                            If var > 4 Then
-                                If mychar = "1" And ivar = 4 Then
+                            If vfdCount > 4 Then
+                                If mychar = "1" And position = 4 Then
                                     frmGroupCtrl.btnRun5.BackColor = Color.YellowGreen
                                     frmGroupCtrl.btnStop5.BackColor = Color.Snow
-                                ElseIf mychar = "0" And ivar = 4 Then
+                                ElseIf mychar = "0" And position = 4 Then
                                     frmGroupCtrl.btnStop5.BackColor = Color.Orange
                                     frmGroupCtrl.btnRun5.BackColor = Color.Snow
                                 End If
                             End If
-                            If var > 5 Then
-                                If mychar = "1" And ivar = 3 Then
+                            If vfdCount > 5 Then
+                                If mychar = "1" And position = 3 Then
                                     frmGroupCtrl.btnRun6.BackColor = Color.YellowGreen
                                     frmGroupCtrl.btnStop6.BackColor = Color.Snow
-                                ElseIf mychar = "0" And ivar = 3 Then
+                                ElseIf mychar = "0" And position = 3 Then
                                     frmGroupCtrl.btnStop6.BackColor = Color.Orange
                                     frmGroupCtrl.btnRun6.BackColor = Color.Snow
                                 End If
@@ -323,7 +324,7 @@ Public Class Form1
                     ' count returns to 0. A fourth clear bit gives 1 and the flag stays. A set bit
                     ' gives 0, and the flag can then clear.
                     If ConnFailFlag(5) = 3 Or ConnFailFlag(4) = 3 Or ConnFailFlag(3) = 3 Or ConnFailFlag(2) = 3 Or ConnFailFlag(1) = 3 Or ConnFailFlag(0) = 3 Then
-                        GRPErrorFLG(jvar) = 1
+                        GRPErrorFLG(groupIndex) = 1
                         For k As Integer = 0 To 5
                             If ConnFailFlag(k) = 3 Then ConnFailFlag(k) = 0
                         Next
@@ -332,7 +333,7 @@ Public Class Form1
                         ' counters of drives past this group's count, which this packet never
                         ' touched.
                         If ConnFailFlag(5) = 0 And ConnFailFlag(4) = 0 And ConnFailFlag(3) = 0 And ConnFailFlag(2) = 0 And ConnFailFlag(1) = 0 And ConnFailFlag(0) = 0 Then
-                            GRPErrorFLG(jvar) = 0
+                            GRPErrorFLG(groupIndex) = 0
                         End If
                     End If
                 End If
