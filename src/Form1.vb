@@ -394,9 +394,9 @@ Public Class Form1
             ' The hex round trip gives back the summed byte: "AB" sums to 131, is formatted as
             ' "83" and parsed back to 131. The value is always 0 to 255, so the conversion cannot
             ' overflow.
-            Dim XMLchkSum As Byte = Convert.ToByte(CalculateChecksum(datatosend), 16)
+            Dim checksum As Byte = Convert.ToByte(CalculateChecksum(datatosend), 16)
             Array.Resize(sendDatas, sendDatas.Length + 2)
-            sendDatas(sendDatas.Length - 2) = XMLchkSum
+            sendDatas(sendDatas.Length - 2) = checksum
             sendDatas(sendDatas.Length - 1) = CMD_FLAG
             udpClient.Send(sendDatas, sendDatas.Length, IPtosend, port)
         Catch ex As Exception
@@ -443,19 +443,19 @@ Public Class Form1
     ''' take. The loop never ends on its own; only Abort stops it.
     ''' </summary>
     Private Sub ThreadPing()
-        Dim x As Boolean
+        Dim reachable As Boolean
         While (1)
             Try
-                x = My.Computer.Network.Ping(My.Settings.IPG1)
+                reachable = My.Computer.Network.Ping(My.Settings.IPG1)
             Catch ex As Exception
-                x = False
+                reachable = False
             End Try
 
             ' Reachable with no group flag shows GreenYellow, reachable with a flag shows Tomato,
             ' and unreachable shows PapayaWhip. The flag is written by the receive thread. The
             ' panels are coloured on the UI thread, which owns them.
             Me.Invoke(New MethodInvoker(Sub()
-            If (x = True) Then
+            If (reachable = True) Then
                 If GRPErrorFLG(0) = 0 Then
                     statusG1.BackColor = Color.GreenYellow
                 Else
@@ -469,13 +469,13 @@ Public Class Form1
             End Sub))
 
             Try
-                x = My.Computer.Network.Ping(My.Settings.IPG2)
+                reachable = My.Computer.Network.Ping(My.Settings.IPG2)
             Catch ex As Exception
-                x = False
+                reachable = False
             End Try
 
             Me.Invoke(New MethodInvoker(Sub()
-            If (x = True) Then
+            If (reachable = True) Then
                 If GRPErrorFLG(1) = 0 Then
                     statusG2.BackColor = Color.GreenYellow
                 Else
@@ -489,13 +489,13 @@ Public Class Form1
             End Sub))
 
             Try
-                x = My.Computer.Network.Ping(My.Settings.IPG3)
+                reachable = My.Computer.Network.Ping(My.Settings.IPG3)
             Catch ex As Exception
-                x = False
+                reachable = False
             End Try
 
             Me.Invoke(New MethodInvoker(Sub()
-            If (x = True) Then
+            If (reachable = True) Then
                 If GRPErrorFLG(2) = 0 Then
                     statusG3.BackColor = Color.GreenYellow
                 Else
@@ -509,13 +509,13 @@ Public Class Form1
             End Sub))
 
             Try
-                x = My.Computer.Network.Ping(My.Settings.IPG4)
+                reachable = My.Computer.Network.Ping(My.Settings.IPG4)
             Catch ex As Exception
-                x = False
+                reachable = False
             End Try
 
             Me.Invoke(New MethodInvoker(Sub()
-            If (x = True) Then
+            If (reachable = True) Then
                 If GRPErrorFLG(3) = 0 Then
                     statusG4.BackColor = Color.GreenYellow
                 Else
@@ -529,13 +529,13 @@ Public Class Form1
             End Sub))
 
             Try
-                x = My.Computer.Network.Ping(My.Settings.IPG5)
+                reachable = My.Computer.Network.Ping(My.Settings.IPG5)
             Catch ex As Exception
-                x = False
+                reachable = False
             End Try
 
             Me.Invoke(New MethodInvoker(Sub()
-            If (x = True) Then
+            If (reachable = True) Then
                 If GRPErrorFLG(4) = 0 Then
                     statusG5.BackColor = Color.GreenYellow
                 Else
@@ -549,13 +549,13 @@ Public Class Form1
             End Sub))
 
             Try
-                x = My.Computer.Network.Ping(My.Settings.IPG6)
+                reachable = My.Computer.Network.Ping(My.Settings.IPG6)
             Catch ex As Exception
-                x = False
+                reachable = False
             End Try
 
             Me.Invoke(New MethodInvoker(Sub()
-            If (x = True) Then
+            If (reachable = True) Then
                 If GRPErrorFLG(5) = 0 Then
                     statusG6.BackColor = Color.GreenYellow
                 Else
@@ -569,13 +569,13 @@ Public Class Form1
             End Sub))
 
             Try
-                x = My.Computer.Network.Ping(My.Settings.IPG7)
+                reachable = My.Computer.Network.Ping(My.Settings.IPG7)
             Catch ex As Exception
-                x = False
+                reachable = False
             End Try
 
             Me.Invoke(New MethodInvoker(Sub()
-            If (x = True) Then
+            If (reachable = True) Then
                 If GRPErrorFLG(6) = 0 Then
                     statusG7.BackColor = Color.GreenYellow
                 Else
