@@ -8,7 +8,7 @@ Imports System.Threading
 Public Class frmGroupCtrl
 
     Dim freq As Double
-    Dim time_flag As Integer
+    Dim tickCount As Integer
     Dim ActiveGroup As Integer
     Dim noofVFD As Integer
     Public flag As Integer
@@ -38,7 +38,7 @@ Public Class frmGroupCtrl
     Dim CMD_FLAG As Byte = &H23
 
 
-    Dim clientThread1 As Thread
+    Dim clientThread As Thread
     Dim port As Short
     ''' <summary>
     ''' Index 0 is VFD1 and index 1 is VFD2. Each counts consecutive link-down reports.
@@ -46,7 +46,7 @@ Public Class frmGroupCtrl
     Dim ConnFailFlag(5) As Short
     Dim GRPErrorFLG(6) As Short
     Public RemoteIpEndPoint As New IPEndPoint(IPAddress.Any, 0)
-    Dim temp3() As String
+    Dim fields() As String
     Dim mychar As Char
     Dim addvfd_flag As Boolean
 
@@ -62,17 +62,17 @@ Public Class frmGroupCtrl
         grpV1.Enabled = True
         grpV2.Enabled = True
 
-        clientThread1 = New Thread(New ThreadStart(AddressOf Me.ThreadPacket1))
+        clientThread = New Thread(New ThreadStart(AddressOf Me.ThreadPacket))
         ' A background thread, so that the process ends when Form1 closes while this window is open.
-        clientThread1.IsBackground = True
+        clientThread.IsBackground = True
 
         Try
 
             port = My.Settings.UDPPort
             ' The same socket both sends and receives, bound to the port the drives are sent to.
             udpClient = New UdpClient(port)
-            clientThread1.Priority = ThreadPriority.Highest
-            clientThread1.Start()
+            clientThread.Priority = ThreadPriority.Highest
+            clientThread.Start()
             TimerEnquiry.Enabled = True
             TimerEnquiry.Start()
 
@@ -82,49 +82,47 @@ Public Class frmGroupCtrl
 
     End Sub
 
-    Sub ThreadPacket1()
+    Sub ThreadPacket()
         Try
-            Dim a() As Byte
-            Dim RemoteIPAddress As String
-            Dim strTEST21 As String
-            Dim mystring As String
+            Dim data() As Byte
+            Dim receivedtext As String
+            Dim bin As String
             While True
                 ' This call blocks until a packet arrives. A receive error, such as a reset reported
                 ' for an earlier send, is skipped; any other exception, including the one from
                 ' closing the socket, leaves the loop, and polling display stops for good.
                 Try
-                    a = udpClient.Receive(RemoteIpEndPoint)
+                    data = udpClient.Receive(RemoteIpEndPoint)
                 Catch ex As SocketException
                     Continue While
                 End Try
-                RemoteIPAddress = RemoteIpEndPoint.Address.ToString()
-                strTEST21 = Encoding.ASCII.GetString(a)
+                receivedtext = Encoding.ASCII.GetString(data)
                 ' Handled on the UI thread, which owns the dials and buttons.
                 Me.Invoke(New MethodInvoker(Sub()
-                If strTEST21.StartsWith("24VAI,") Then
-                    temp3 = Split(strTEST21, ",")
+                If receivedtext.StartsWith("24VAI,") Then
+                    fields = Split(receivedtext, ",")
                     Dim freqV1 As Short
                     Dim freqV2 As Short
                     Dim linkStatus As Short
                     ' Packets that are short or have unparsable fields are skipped. A field above
                     ' 32767 also fails Short.TryParse and is skipped.
-                    If temp3.Length < 4 OrElse _
-                        Not Short.TryParse(temp3(1), freqV1) OrElse _
-                        Not Short.TryParse(temp3(2), freqV2) OrElse _
-                        Not Short.TryParse(temp3(3), linkStatus) Then
+                    If fields.Length < 4 OrElse _
+                        Not Short.TryParse(fields(1), freqV1) OrElse _
+                        Not Short.TryParse(fields(2), freqV2) OrElse _
+                        Not Short.TryParse(fields(3), linkStatus) Then
                         Return
                     End If
                     ' Frequencies arrive in hundredths, so 5000 shows as 50.00 on a dial scaled 0
                     ' to 60.
                     DialV1.Value = (freqV1 / 100)
                     DialV2.Value = (freqV2 / 100)
-                    mystring = Convert.ToString(linkStatus, 2).PadLeft(8, "0"c)
+                    bin = Convert.ToString(linkStatus, 2).PadLeft(8, "0"c)
 
                     ' GetChar is 1-based, so position 8 is bit 0 (VFD1 link) and position 7 is bit
                     ' 1 (VFD2 link). This holds only while the string is exactly 8 characters,
                     ' which means linkStatus is 0 to 255. For example, 2 gives "00000010": VFD1
                     ' down, VFD2 up.
-                    mychar = GetChar(mystring, 8)
+                    mychar = GetChar(bin, 8)
 
                     If mychar = "1" Then
                         DialV1.BackColor = Color.SeaShell
@@ -140,7 +138,7 @@ Public Class frmGroupCtrl
                         End If
                     End If
 
-                    mychar = GetChar(mystring, 7)
+                    mychar = GetChar(bin, 7)
                     If mychar = "1" Then
                         DialV2.BackColor = Color.SeaShell
                         DialV2.DialColor = Color.YellowGreen
@@ -199,17 +197,17 @@ Public Class frmGroupCtrl
 
         Try
             port = My.Settings.UDPPort
-            Dim bytesm() As Byte
+            Dim sendDatas() As Byte
             Dim checksum As Byte
 
-            bytesm = Encoding.Default.GetBytes(datatosend)
+            sendDatas = Encoding.Default.GetBytes(datatosend)
             ' The checksum byte and CMD_FLAG are appended after the text. For example, "AB" sums
             ' to 0x41+0x42 = 0x83, giving "AB", 0x83, 0x23.
             checksum = Convert.ToByte(CalculateChecksum(datatosend), 16)
-            Array.Resize(bytesm, bytesm.Length + 2)
-            bytesm(bytesm.Length - 2) = checksum
-            bytesm(bytesm.Length - 1) = CMD_FLAG
-            udpClient.Send(bytesm, bytesm.Length, IPtosend, port)
+            Array.Resize(sendDatas, sendDatas.Length + 2)
+            sendDatas(sendDatas.Length - 2) = checksum
+            sendDatas(sendDatas.Length - 1) = CMD_FLAG
+            udpClient.Send(sendDatas, sendDatas.Length, IPtosend, port)
 
         Catch ex As Exception
 
@@ -246,8 +244,8 @@ Public Class frmGroupCtrl
         flag = 0
         Try
             If Not udpClient Is Nothing Then
-                If clientThread1.IsAlive Then
-                    clientThread1.Abort()
+                If clientThread.IsAlive Then
+                    clientThread.Abort()
                 End If
                 udpClient.Close()
             End If
@@ -272,9 +270,9 @@ Public Class frmGroupCtrl
         Sendmymessage("10V2S", My.Settings.IPtoSend)
     End Sub
     Private Sub TimerEnquiry_Tick(sender As System.Object, e As System.EventArgs) Handles TimerEnquiry.Tick
-        ' Runs every 1500 ms. Replies starting with "24VAI," are handled in ThreadPacket1.
+        ' Runs every 1500 ms. Replies starting with "24VAI," are handled in ThreadPacket.
         Sendmymessage("24VAInfo", My.Settings.IPtoSend)
-        time_flag += 1
+        tickCount += 1
     End Sub
 
     Private Sub btnSetV1_Click(sender As System.Object, e As System.EventArgs) Handles btnSetV1.Click
