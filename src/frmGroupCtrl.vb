@@ -225,7 +225,7 @@ Public Class frmGroupCtrl
 
         For Each singleByte As Byte In byteToCalculate
 
-            checksum += CInt(singleByte)
+            checksum += singleByte
 
         Next
 
